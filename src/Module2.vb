@@ -1,0 +1,120 @@
+Imports System.IO
+
+Module Module2
+    Public SMR_SAddr As Byte = &H70
+    Public ModeSlaveFlag As Boolean = True
+    Public AutoRunSlaveFlag As Boolean = False
+    Public SetSVoltage As Int16
+    Public SetSCunrrent As Int16
+    Public DisSVoltage As Int16
+    Public DisSCunrrent As Int16
+
+    Public StrTxt As String
+    Public AutoRunSlaveCount As Integer
+    Public AutoRunSlaveLen As Integer
+    Public AutoRunSlaveV() As Int32
+    Public AutoRunSlaveA() As Int32
+    Public AutoRunSlaveT() As Int32
+    Public SlaveVTemp As Int32
+    Public SlaveATemp As Int32
+
+    Public Sub Read()
+        Try
+            Dim r As IO.StreamReader = New IO.StreamReader(Environment.CurrentDirectory + "\mcps.txt")
+            Dim line As String = r.ReadLine()
+            ' A first line starting with "MCP" is the header, and the loop reads only the lines
+            ' after it.
+            If Not (Mid(line, 1, 3) = "MCP") Then
+                r.Close()
+                TxtInitialize()
+                r = New IO.StreamReader(Environment.CurrentDirectory + "\mcps.txt")
+            End If
+            Dim count As Integer
+            While Not r.EndOfStream
+                line = r.ReadLine()
+                ' Removing empty entries collapses the padding in the default file into four
+                ' fields: flag, voltage, current and time.
+                Dim values() As String = line.Split(" ".ToCharArray, StringSplitOptions.RemoveEmptyEntries)
+                ' Rows are addressed by count from 0, so the grid must be empty when this starts.
+                main.DataGridViewPCS.Rows.Add(1)
+                For i As Integer = 0 To values.Length - 1
+                    If i = 0 Then
+                        If values(i) = "Ture" Then
+                            main.DataGridViewPCS.Rows(count).Cells(i).Value = True
+                        ElseIf values(i) = "False" Then
+                            main.DataGridViewPCS.Rows(count).Cells(i).Value = False
+                        End If
+                    ElseIf i = 1 Then
+                        main.DataGridViewPCS.Rows(count).Cells(i).Value = values(i)
+                        If main.DataGridViewPCS.Rows(count).Cells(1).Value > SetVMax Then
+                            main.DataGridViewPCS.Rows(count).Cells(1).Value = SetVMax
+                        End If
+                    ElseIf i = 2 Then
+                        main.DataGridViewPCS.Rows(count).Cells(i).Value = values(i)
+                        If main.DataGridViewPCS.Rows(count).Cells(2).Value > SetAMax Then
+                            main.DataGridViewPCS.Rows(count).Cells(2).Value = SetAMax
+                        End If
+                    ElseIf i = 3 Then
+                        main.DataGridViewPCS.Rows(count).Cells(i).Value = values(i)
+                        ' Times outside 1 to 3600 become 1, so 0 and 4000 both give 1.
+                        If main.DataGridViewPCS.Rows(count).Cells(3).Value > 3600 Or main.DataGridViewPCS.Rows(count).Cells(3).Value < 1 Then
+                            main.DataGridViewPCS.Rows(count).Cells(3).Value = 1
+                        End If
+                    End If
+                Next
+                count += 1
+            End While
+            r.Close()
+        Catch ex As Exception
+            ' On any failure, rows already added stay in the grid.
+            MessageBox.Show(ex.Message)
+        End Try
+    End Sub
+    Public Sub TxtInitialize()
+        Dim StrTxt As String
+        Dim w As IO.StreamWriter = New IO.StreamWriter(Environment.CurrentDirectory + "\mcp1.mcp")
+        StrTxt = "MCP" & Space(4) & "Voltage(V)" & Space(1) & "Current(A)" & Space(1) & "Time(S)" & vbCrLf
+        For i = 1 To 10
+            StrTxt = StrTxt & "False     0        0       1" & vbCrLf
+        Next
+        w.Write(StrTxt)
+        w.Close()
+    End Sub
+
+
+    Public Sub ChangeConfigFile(ByVal nb As Int16, ByVal Str As String)
+        ' The whole file is read and closed first, because the writer below empties it on opening.
+        Dim w As IO.StreamReader = New IO.StreamReader(Environment.CurrentDirectory + "\Config.ini")
+        Dim StrTxt As String = ""
+        Dim StrRead As String
+        While Not w.EndOfStream
+            StrTxt = StrTxt & w.ReadLine() & vbCrLf
+        End While
+        w.Close()
+
+        Dim we As IO.StreamWriter = New IO.StreamWriter(Environment.CurrentDirectory + "\Config.ini")
+        Select Case nb
+            Case 6
+                ' Cases 6 and 7 edit the last line by position and expect two one-character
+                ' fields, as in "0 0". With "...0 0" & vbCrLf and Str "5", case 6 gives "...5 0"
+                ' and case 7 gives "...0 5". The trailing line break is dropped.
+                StrRead = Mid(StrTxt, Len(StrTxt) - 3, 2)
+                StrTxt = Mid(StrTxt, 1, Len(StrTxt) - 5) + Str + StrRead
+            Case 7
+                StrTxt = Mid(StrTxt, 1, Len(StrTxt) - 3) + Str
+        End Select
+        we.Write(StrTxt)
+        we.Close()
+    End Sub
+
+    Public Sub CreateConfigFile(ByVal nb As Int16, ByVal Str As String)
+        Dim CreateNewConfigFile As IO.StreamWriter = New IO.StreamWriter(Environment.CurrentDirectory + "\Config.ini")
+        Dim StrTxt As String
+
+        ' The last line "0 0" holds the two fields ChangeConfigFile rewrites by position.
+        StrTxt = "[COM_SETUP]" & vbCrLf & "COM3,19200,8,0,0" & vbCrLf
+        StrTxt = StrTxt & "[Colro]" & vbCrLf & "0 0"
+        CreateNewConfigFile.Write(StrTxt)
+        CreateNewConfigFile.Close()
+    End Sub
+End Module
