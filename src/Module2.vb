@@ -39,7 +39,7 @@ Module Module2
                 main.DataGridViewPCS.Rows.Add(1)
                 For i As Integer = 0 To values.Length - 1
                     If i = 0 Then
-                        If values(i) = "Ture" Then
+                        If values(i) = "True" Then
                             main.DataGridViewPCS.Rows(count).Cells(i).Value = True
                         ElseIf values(i) = "False" Then
                             main.DataGridViewPCS.Rows(count).Cells(i).Value = False

@@ -1,0 +1,201 @@
+Imports M50
+
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' Each test runs in a new folder, with the main window shown as the program shows it.
+''' </summary>
+Public Class Tests
+    Implements IDisposable
+
+    Private ReadOnly Folder As String = IO.Path.Combine(IO.Path.GetTempPath(), IO.Path.GetRandomFileName())
+
+    Public Sub New()
+        IO.Directory.CreateDirectory(Folder)
+        Environment.CurrentDirectory = Folder
+        SourceType = 0
+        CommunicationFlag = False
+        AdjStstus = ""
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        M50.My.MyProject.Forms.FormSet = Nothing
+        M50.My.MyProject.Forms.main = Nothing
+        Environment.CurrentDirectory = IO.Path.GetTempPath()
+        IO.Directory.Delete(Folder, True)
+    End Sub
+
+    Private ReadOnly Property Window As main
+        Get
+            Return M50.My.MyProject.Forms.main
+        End Get
+    End Property
+
+    Private ReadOnly Property Dialog As FormSet
+        Get
+            Return M50.My.MyProject.Forms.FormSet
+        End Get
+    End Property
+
+    Private Sub Start(ByVal ParamArray Steps() As String)
+        IO.File.WriteAllText(IO.Path.Combine(Folder, "mcps.txt"), String.Join(vbCrLf, Steps) & vbCrLf)
+        Window.Show()
+    End Sub
+
+    Private Sub Open(ByVal Mode As String, ByVal Value As Integer, ByVal Maximum As Integer)
+        AdjStstus = Mode
+        SetTemp = Value
+        Dialog.TrackBar_adj.Maximum = Maximum
+        Dialog.TrackBar_adj.Value = Value
+        Window.Enabled = False
+        Dialog.Show()
+    End Sub
+
+    ''' <summary>Lets TimerSetDis tick once and returns what LabelSet then shows.</summary>
+    Private Function Display() As String
+        Dialog.LabelSet.Text = ""
+        Dim Until As Date = Now.AddSeconds(5)
+        While Dialog.LabelSet.Text = "" And Now < Until
+            Application.DoEvents()
+            Threading.Thread.Sleep(10)
+        End While
+        Return Dialog.LabelSet.Text
+    End Function
+
+    Private Const Header As String = "MCP    Voltage(V) Current(A) Time(S)"
+
+    <Fact>
+    Public Sub ReadFollowsHeaderFlagsAndLimits()
+        Start(Header, "True 12.3 1.5 10", "False 150 20 0", "Other 5 0.29 4000")
+        Dim Grid As DataGridView = Window.DataGridViewPCS
+        Assert.Equal(3, Grid.Rows.Count)
+        Assert.Equal(True, Grid.Rows(0).Cells(0).Value)
+        Assert.Equal("12.3", Grid.Rows(0).Cells(1).Value)
+        Assert.Equal("10", Grid.Rows(0).Cells(3).Value)
+        Assert.Equal(False, Grid.Rows(1).Cells(0).Value)
+        Assert.Equal(SetVMax, Grid.Rows(1).Cells(1).Value)
+        Assert.Equal(SetAMax, Grid.Rows(1).Cells(2).Value)
+        Assert.Equal(1, Grid.Rows(1).Cells(3).Value)
+        Assert.Null(Grid.Rows(2).Cells(0).Value)
+        Assert.Equal(1, Grid.Rows(2).Cells(3).Value)
+        Assert.True(IO.File.Exists(IO.Path.Combine(Folder, "Config.ini")))
+    End Sub
+
+    <Fact>
+    Public Sub ReadTakesEveryLineWithoutHeader()
+        Start("True 1 2 3", "False 4 5 6")
+        Assert.Equal(2, Window.DataGridViewPCS.Rows.Count)
+        Assert.Equal("1", Window.DataGridViewPCS.Rows(0).Cells(1).Value)
+    End Sub
+
+    <Fact>
+    Public Sub OkStoresMemories()
+        Start(Header)
+        Open("SetM3V", 45, 999)
+        Dialog.ButtonOk.PerformClick()
+        Open("SetS9A", 123, 999)
+        Dialog.ButtonOk.PerformClick()
+        Assert.Equal(45, SetMV(3))
+        Assert.Equal(123, SetSA(9))
+        Assert.True(Window.Enabled)
+    End Sub
+
+    <Fact>
+    Public Sub OkScalesGridCellsAndEnablesSave()
+        Start(Header, "False 0 0 1")
+        Window.DataGridViewPCS.CurrentCell = Window.DataGridViewPCS.Rows(0).Cells(2)
+        Open("ViewAS", 123, 999)
+        Dialog.ButtonOk.PerformClick()
+        Assert.Equal(1.23, Window.DataGridViewPCS.Rows(0).Cells(2).Value)
+        Assert.True(Window.SaveSlave.Enabled)
+        Assert.False(Window.SaveMaster.Enabled)
+        Window.DataGridViewPCM.Rows.Add(1)
+        Window.DataGridViewPCM.CurrentCell = Window.DataGridViewPCM.Rows(0).Cells(2)
+        SourceType = 4
+        Open("ViewAM", 45, 999)
+        Dialog.ButtonOk.PerformClick()
+        Assert.Equal(4.5, Window.DataGridViewPCM.Rows(0).Cells(2).Value)
+        Assert.True(Window.SaveMaster.Enabled)
+    End Sub
+
+    <Fact>
+    Public Sub OkSendsOutputSettingOnlyWithLink()
+        Start(Header)
+        Cmd_count = 0
+        Open("SetMA", 45, 999)
+        Dialog.ButtonOk.PerformClick()
+        Assert.Equal(0, Cmd_count)
+        Assert.Equal("", AdjStstus)
+        CommunicationFlag = True
+        Open("SetSV", 45, 999)
+        Dialog.ButtonOk.PerformClick()
+        Assert.Equal(16, Cmd_count)
+    End Sub
+
+    <Fact>
+    Public Sub CancelStoresNothing()
+        Start(Header)
+        SetMV(0) = 0
+        Open("SetM0V", 45, 999)
+        Dialog.ButtonHHInc.Enabled = True
+        Dialog.ButtonCancel.PerformClick()
+        Assert.Equal(0, SetMV(0))
+        Assert.True(Window.Enabled)
+        Assert.False(M50.My.MyProject.Forms.FormSet.ButtonHHInc.Enabled)
+    End Sub
+
+    <Fact>
+    Public Sub StepButtonsKeepWithinLimits()
+        Start(Header)
+        Open("SetMV", 950, 999)
+        Dialog.ButtonHInc.PerformClick()
+        Assert.Equal(999, SetTemp)
+        Assert.Equal(999, Dialog.TrackBar_adj.Value)
+        Dialog.ButtonLInc.PerformClick()
+        Assert.Equal(999, SetTemp)
+        SetTemp = 50
+        Dialog.ButtonHDec.PerformClick()
+        Assert.Equal(50, SetTemp)
+        Dialog.ButtonMDec.PerformClick()
+        Assert.Equal(40, SetTemp)
+    End Sub
+
+    <Fact>
+    Public Sub TimeStepsNeverReachZero()
+        Start(Header)
+        Open("TimeS", 1000, 3600)
+        Dialog.ButtonHHDec.Enabled = True
+        Dialog.ButtonHHDec.PerformClick()
+        Assert.Equal(1, SetTemp)
+        Dialog.ButtonLDec.PerformClick()
+        Assert.Equal(1, SetTemp)
+        Assert.Equal(1, Dialog.TrackBar_adj.Value)
+    End Sub
+
+    <Theory>
+    <InlineData("SetMV", 0, 45, "04.5")>
+    <InlineData("SetM1V", 0, 7, "00.7")>
+    <InlineData("ViewVS", 0, 123, "12.3")>
+    <InlineData("SetMA", 0, 45, "0.45")>
+    <InlineData("SetMA", 4, 45, " 4.5")>
+    <InlineData("SetM2A", 5, 45, "04.5")>
+    <InlineData("SetS2A", 4, 5, "0.05")>
+    <InlineData("TimeM", 0, 42, "0042")>
+    <InlineData("TimeS", 0, 3600, "3600")>
+    Public Sub DisplayShowsModeFormat(ByVal Mode As String, ByVal Source As Integer, ByVal Value As Integer, ByVal Shown As String)
+        Start(Header)
+        SourceType = Source
+        Open(Mode, Value, 3600)
+        Assert.Equal(Shown, Display())
+    End Sub
+
+    <Fact>
+    Public Sub ConfigFileChangesByPosition()
+        CreateConfigFile(0, "")
+        ChangeConfigFile(6, "5")
+        Dim Path As String = IO.Path.Combine(Folder, "Config.ini")
+        Assert.EndsWith("[Colro]" & vbCrLf & "5 0", IO.File.ReadAllText(Path))
+        ChangeConfigFile(7, "3")
+        Assert.EndsWith("[Colro]" & vbCrLf & "5 3", IO.File.ReadAllText(Path))
+    End Sub
+End Class
