@@ -42,13 +42,14 @@ Public Class Tests
         Window.Show()
     End Sub
 
+    ' A double-click on a cell makes it current and raises CellDoubleClick.
+    Private Sub DoubleClick(ByVal Grid As DataGridView, ByVal Row As Integer, ByVal Column As Integer)
+        Grid.CurrentCell = Grid.Rows(Row).Cells(Column)
+        GetType(DataGridView).GetMethod("OnCellDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Grid, {New DataGridViewCellEventArgs(Column, Row)})
+    End Sub
+
     Private Sub Open(ByVal Mode As String, ByVal Value As Integer, ByVal Maximum As Integer)
-        AdjStstus = Mode
-        SetTemp = Value
-        Dialog.TrackBar_adj.Maximum = Maximum
-        Dialog.TrackBar_adj.Value = Value
-        Window.Enabled = False
-        Dialog.Show()
+        Window.OpenSet(Mode, Value, Maximum)
     End Sub
 
     ''' <summary>Lets TimerSetDis tick once and returns what LabelSet then shows.</summary>
@@ -89,15 +90,35 @@ Public Class Tests
     End Sub
 
     <Fact>
-    Public Sub OkStoresMemories()
-        Start(Header)
-        Open("SetM3V", 45, 999)
+    Public Sub MainOpensDialogAtStartValue()
+        Start(Header, "True 12.3 0.29 10")
+        DoubleClick(Window.DataGridViewPCS, 0, 2)
+        Assert.Equal("ViewAS", AdjStstus)
+        Assert.Equal(29, SetTemp)
+        Assert.Equal(999, Dialog.TrackBar_adj.Maximum)
+        Assert.False(Window.Enabled)
+        Dialog.ButtonLInc.PerformClick()
         Dialog.ButtonOk.PerformClick()
-        Open("SetS9A", 123, 999)
-        Dialog.ButtonOk.PerformClick()
-        Assert.Equal(45, SetMV(3))
-        Assert.Equal(123, SetSA(9))
+        Assert.Equal(0.3, Window.DataGridViewPCS.Rows(0).Cells(2).Value)
         Assert.True(Window.Enabled)
+
+        SetMV(3) = 101
+        Window.NumericMemM.Value = 3
+        Window.ButtonMemMV.PerformClick()
+        Assert.Equal("SetM3V", AdjStstus)
+        Assert.Equal(101, Dialog.TrackBar_adj.Value)
+        Dialog.TrackBar_adj.Value = 120
+        Dialog.ButtonOk.PerformClick()
+        Assert.Equal(120, SetMV(3))
+
+        DoubleClick(Window.DataGridViewPCS, 0, 3)
+        Assert.Equal("TimeS", AdjStstus)
+        Assert.Equal(10, SetTemp)
+        Assert.Equal(3600, Dialog.TrackBar_adj.Maximum)
+        Assert.True(Dialog.ButtonHHInc.Enabled)
+        Dialog.ButtonHHInc.PerformClick()
+        Dialog.ButtonOk.PerformClick()
+        Assert.Equal(1010, Window.DataGridViewPCS.Rows(0).Cells(3).Value)
     End Sub
 
     <Fact>
@@ -134,14 +155,16 @@ Public Class Tests
 
     <Fact>
     Public Sub CancelStoresNothing()
-        Start(Header)
-        SetMV(0) = 0
-        Open("SetM0V", 45, 999)
-        Dialog.ButtonHHInc.Enabled = True
-        Dialog.ButtonCancel.PerformClick()
-        Assert.Equal(0, SetMV(0))
+        Start(Header, "False 0 0 5")
+        DoubleClick(Window.DataGridViewPCS, 0, 3)
+        Dim Opened As FormSet = Dialog
+        Assert.True(Opened.ButtonHHInc.Enabled)
+        Opened.ButtonLInc.PerformClick()
+        Opened.ButtonCancel.PerformClick()
+        Assert.Equal("5", Window.DataGridViewPCS.Rows(0).Cells(3).Value)
+        Assert.False(Window.SaveSlave.Enabled)
         Assert.True(Window.Enabled)
-        Assert.False(M50.My.MyProject.Forms.FormSet.ButtonHHInc.Enabled)
+        Assert.False(Opened.ButtonHHInc.Enabled)
     End Sub
 
     <Fact>
@@ -164,7 +187,6 @@ Public Class Tests
     Public Sub TimeStepsNeverReachZero()
         Start(Header)
         Open("TimeS", 1000, 3600)
-        Dialog.ButtonHHDec.Enabled = True
         Dialog.ButtonHHDec.PerformClick()
         Assert.Equal(1, SetTemp)
         Dialog.ButtonLDec.PerformClick()
