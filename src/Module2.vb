@@ -18,16 +18,21 @@ Module Module2
     Public SlaveVTemp As Int32
     Public SlaveATemp As Int32
 
-    Public Sub Read()
+    ''' <summary>
+    ''' Reads a program file of the current folder into an empty grid. A missing file is first
+    ''' written with the ten default steps.
+    ''' </summary>
+    Public Sub Read(ByVal Grid As DataGridView, ByVal FileName As String)
         Try
-            Dim r As IO.StreamReader = New IO.StreamReader(Environment.CurrentDirectory + "\mcps.txt")
+            If Not File.Exists(Environment.CurrentDirectory + FileName) Then TxtInitialize(FileName)
+            Dim r As IO.StreamReader = New IO.StreamReader(Environment.CurrentDirectory + FileName)
             Dim line As String = r.ReadLine()
             ' A first line starting with "MCP" is the header, and the loop reads only the lines
             ' after it.
             If Not (Mid(line, 1, 3) = "MCP") Then
                 r.Close()
                 TxtInitialize()
-                r = New IO.StreamReader(Environment.CurrentDirectory + "\mcps.txt")
+                r = New IO.StreamReader(Environment.CurrentDirectory + FileName)
             End If
             Dim count As Integer
             While Not r.EndOfStream
@@ -36,29 +41,29 @@ Module Module2
                 ' fields: flag, voltage, current and time.
                 Dim values() As String = line.Split(" ".ToCharArray, StringSplitOptions.RemoveEmptyEntries)
                 ' Rows are addressed by count from 0, so the grid must be empty when this starts.
-                main.DataGridViewPCS.Rows.Add(1)
+                Grid.Rows.Add(1)
                 For i As Integer = 0 To values.Length - 1
                     If i = 0 Then
                         If values(i) = "True" Then
-                            main.DataGridViewPCS.Rows(count).Cells(i).Value = True
+                            Grid.Rows(count).Cells(i).Value = True
                         ElseIf values(i) = "False" Then
-                            main.DataGridViewPCS.Rows(count).Cells(i).Value = False
+                            Grid.Rows(count).Cells(i).Value = False
                         End If
                     ElseIf i = 1 Then
-                        main.DataGridViewPCS.Rows(count).Cells(i).Value = values(i)
-                        If main.DataGridViewPCS.Rows(count).Cells(1).Value > SetVMax Then
-                            main.DataGridViewPCS.Rows(count).Cells(1).Value = SetVMax
+                        Grid.Rows(count).Cells(i).Value = values(i)
+                        If Grid.Rows(count).Cells(1).Value > SetVMax Then
+                            Grid.Rows(count).Cells(1).Value = SetVMax
                         End If
                     ElseIf i = 2 Then
-                        main.DataGridViewPCS.Rows(count).Cells(i).Value = values(i)
-                        If main.DataGridViewPCS.Rows(count).Cells(2).Value > SetAMax Then
-                            main.DataGridViewPCS.Rows(count).Cells(2).Value = SetAMax
+                        Grid.Rows(count).Cells(i).Value = values(i)
+                        If Grid.Rows(count).Cells(2).Value > SetAMax Then
+                            Grid.Rows(count).Cells(2).Value = SetAMax
                         End If
                     ElseIf i = 3 Then
-                        main.DataGridViewPCS.Rows(count).Cells(i).Value = values(i)
+                        Grid.Rows(count).Cells(i).Value = values(i)
                         ' Times outside 1 to 3600 become 1, so 0 and 4000 both give 1.
-                        If main.DataGridViewPCS.Rows(count).Cells(3).Value > 3600 Or main.DataGridViewPCS.Rows(count).Cells(3).Value < 1 Then
-                            main.DataGridViewPCS.Rows(count).Cells(3).Value = 1
+                        If Grid.Rows(count).Cells(3).Value > 3600 Or Grid.Rows(count).Cells(3).Value < 1 Then
+                            Grid.Rows(count).Cells(3).Value = 1
                         End If
                     End If
                 Next
@@ -70,14 +75,27 @@ Module Module2
             MessageBox.Show(ex.Message)
         End Try
     End Sub
-    Public Sub TxtInitialize()
+    Public Sub TxtInitialize(Optional ByVal FileName As String = "\mcp1.mcp")
         Dim StrTxt As String
-        Dim w As IO.StreamWriter = New IO.StreamWriter(Environment.CurrentDirectory + "\mcp1.mcp")
+        Dim w As IO.StreamWriter = New IO.StreamWriter(Environment.CurrentDirectory + FileName)
         StrTxt = "MCP" & Space(4) & "Voltage(V)" & Space(1) & "Current(A)" & Space(1) & "Time(S)" & vbCrLf
         For i = 1 To 10
             StrTxt = StrTxt & "False     0        0       1" & vbCrLf
         Next
         w.Write(StrTxt)
+        w.Close()
+    End Sub
+
+    ''' <summary>
+    ''' Writes a grid as Read parses it: TxtInitialize's header, then each step's flag (an empty
+    ''' check box is False), voltage, current and time.
+    ''' </summary>
+    Public Sub Save(ByVal Grid As DataGridView, ByVal FileName As String)
+        Dim w As IO.StreamWriter = New IO.StreamWriter(Environment.CurrentDirectory + FileName)
+        w.Write("MCP" & Space(4) & "Voltage(V)" & Space(1) & "Current(A)" & Space(1) & "Time(S)" & vbCrLf)
+        For Each Row As DataGridViewRow In Grid.Rows
+            w.Write(CBool(Row.Cells(0).Value) & " " & Row.Cells(1).Value & " " & Row.Cells(2).Value & " " & Row.Cells(3).Value & vbCrLf)
+        Next
         w.Close()
     End Sub
 

@@ -2,7 +2,25 @@ Public Class main
 
     Private Sub main_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         If Not IO.File.Exists(Environment.CurrentDirectory + "\Config.ini") Then CreateConfigFile(0, "")
-        Call Read()
+        Call Read(DataGridViewPCM, "\mcpm.txt")
+        Call Read(DataGridViewPCS, "\mcps.txt")
+    End Sub
+
+    Private Sub SaveMaster_Click(sender As System.Object, e As System.EventArgs) Handles SaveMaster.Click
+        Save(DataGridViewPCM, "\mcpm.txt")
+        SaveMaster.Enabled = False
+    End Sub
+
+    Private Sub SaveSlave_Click(sender As System.Object, e As System.EventArgs) Handles SaveSlave.Click
+        Save(DataGridViewPCS, "\mcps.txt")
+        SaveSlave.Enabled = False
+    End Sub
+
+    ' Toggling a step's check box is an edit: it is committed at once and enables its side's Save.
+    Private Sub Program_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles DataGridViewPCM.CellContentClick, DataGridViewPCS.CellContentClick
+        If e.ColumnIndex <> 0 Or e.RowIndex < 0 Then Return
+        sender.CommitEdit(DataGridViewDataErrorContexts.Commit)
+        If sender Is DataGridViewPCM Then SaveMaster.Enabled = True Else SaveSlave.Enabled = True
     End Sub
 
     ''' <summary>

@@ -42,10 +42,14 @@ Public Class Tests
         Window.Show()
     End Sub
 
-    ' A double-click on a cell makes it current and raises CellDoubleClick.
-    Private Sub DoubleClick(ByVal Grid As DataGridView, ByVal Row As Integer, ByVal Column As Integer)
+    ' A click on a cell makes it current, then the grid raises the event of what the click does.
+    Private Sub Raise(ByVal Grid As DataGridView, ByVal Handler As String, ByVal Row As Integer, ByVal Column As Integer)
         Grid.CurrentCell = Grid.Rows(Row).Cells(Column)
-        GetType(DataGridView).GetMethod("OnCellDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Grid, {New DataGridViewCellEventArgs(Column, Row)})
+        GetType(DataGridView).GetMethod(Handler, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Grid, {New DataGridViewCellEventArgs(Column, Row)})
+    End Sub
+
+    Private Sub DoubleClick(ByVal Grid As DataGridView, ByVal Row As Integer, ByVal Column As Integer)
+        Raise(Grid, "OnCellDoubleClick", Row, Column)
     End Sub
 
     Private Sub Open(ByVal Mode As String, ByVal Value As Integer, ByVal Maximum As Integer)
@@ -209,6 +213,32 @@ Public Class Tests
         SourceType = Source
         Open(Mode, Value, 3600)
         Assert.Equal(Shown, Display())
+    End Sub
+
+    <Fact>
+    Public Sub SavedStepsReadBack()
+        Start(Header, "True 12.3 0.29 10", "False 5 1.5 60")
+        Dim Master As DataGridView = Window.DataGridViewPCM
+        Assert.Equal(10, Master.Rows.Count)
+        Assert.Equal({False, "0", "0", "1"}, Master.Rows(9).Cells.Cast(Of DataGridViewCell).Select(Function(Cell) Cell.Value))
+        Assert.False(Window.SaveMaster.Enabled)
+        Raise(Master, "OnCellContentClick", 1, 0)
+        Assert.Equal(True, Master.Rows(1).Cells(0).Value)
+        Window.SaveMaster.PerformClick()
+        DoubleClick(Window.DataGridViewPCS, 1, 1)
+        Dialog.ButtonLInc.PerformClick()
+        Dialog.ButtonOk.PerformClick()
+        Window.SaveSlave.PerformClick()
+        Assert.False(Window.SaveMaster.Enabled Or Window.SaveSlave.Enabled)
+
+        M50.My.MyProject.Forms.main = Nothing
+        Window.Show()
+        Assert.Equal(True, Window.DataGridViewPCM.Rows(1).Cells(0).Value)
+        Assert.Equal(False, Window.DataGridViewPCM.Rows(2).Cells(0).Value)
+        Assert.Equal(10, Window.DataGridViewPCM.Rows.Count)
+        Dim Slave As DataGridView = Window.DataGridViewPCS
+        Assert.Equal({True, "12.3", "0.29", "10"}, Slave.Rows(0).Cells.Cast(Of DataGridViewCell).Select(Function(Cell) Cell.Value))
+        Assert.Equal({False, "5.1", "1.5", "60"}, Slave.Rows(1).Cells.Cast(Of DataGridViewCell).Select(Function(Cell) Cell.Value))
     End Sub
 
     <Fact>
