@@ -1,7 +1,3 @@
-Imports M50
-
-<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
-
 ''' <summary>
 ''' Each test runs in a new folder, with the main window shown as the program shows it.
 ''' </summary>
@@ -126,21 +122,17 @@ Public Class Tests
     End Sub
 
     <Fact>
-    Public Sub OkScalesGridCellsAndEnablesSave()
-        Start(Header, "False 0 0 1")
-        Window.DataGridViewPCS.CurrentCell = Window.DataGridViewPCS.Rows(0).Cells(2)
-        Open("ViewAS", 123, 999)
-        Dialog.ButtonOk.PerformClick()
-        Assert.Equal(1.23, Window.DataGridViewPCS.Rows(0).Cells(2).Value)
-        Assert.True(Window.SaveSlave.Enabled)
-        Assert.False(Window.SaveMaster.Enabled)
-        Window.DataGridViewPCM.Rows.Add(1)
-        Window.DataGridViewPCM.CurrentCell = Window.DataGridViewPCM.Rows(0).Cells(2)
+    Public Sub MasterCurrentInTenthsOnSourceType4()
+        Start(Header)
         SourceType = 4
-        Open("ViewAM", 45, 999)
+        DoubleClick(Window.DataGridViewPCM, 0, 2)
+        Assert.Equal("ViewAM", AdjStstus)
+        Assert.Equal(100, Dialog.TrackBar_adj.Maximum)
+        Dialog.TrackBar_adj.Value = 45
         Dialog.ButtonOk.PerformClick()
         Assert.Equal(4.5, Window.DataGridViewPCM.Rows(0).Cells(2).Value)
         Assert.True(Window.SaveMaster.Enabled)
+        Assert.False(Window.SaveSlave.Enabled)
     End Sub
 
     <Fact>
