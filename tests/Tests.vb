@@ -48,10 +48,6 @@ Public Class Tests
         Raise(Grid, "OnCellDoubleClick", Row, Column)
     End Sub
 
-    Private Sub Open(ByVal Mode As String, ByVal Value As Integer, ByVal Maximum As Integer)
-        Window.OpenSet(Mode, Value, Maximum)
-    End Sub
-
     ''' <summary>Lets TimerSetDis tick once and returns what LabelSet then shows.</summary>
     Private Function Display() As String
         Dialog.LabelSet.Text = ""
@@ -139,12 +135,12 @@ Public Class Tests
     Public Sub OkSendsOutputSettingOnlyWithLink()
         Start(Header)
         Cmd_count = 0
-        Open("SetMA", 45, 999)
+        Window.OpenSet("SetMA", 45, 999)
         Dialog.ButtonOk.PerformClick()
         Assert.Equal(0, Cmd_count)
         Assert.Equal("", AdjStstus)
         CommunicationFlag = True
-        Open("SetSV", 45, 999)
+        Window.OpenSet("SetSV", 45, 999)
         Dialog.ButtonOk.PerformClick()
         Assert.Equal(16, Cmd_count)
     End Sub
@@ -166,7 +162,7 @@ Public Class Tests
     <Fact>
     Public Sub StepButtonsKeepWithinLimits()
         Start(Header)
-        Open("SetMV", 950, 999)
+        Window.OpenSet("SetMV", 950, 999)
         Dialog.ButtonHInc.PerformClick()
         Assert.Equal(999, SetTemp)
         Assert.Equal(999, Dialog.TrackBar_adj.Value)
@@ -182,7 +178,7 @@ Public Class Tests
     <Fact>
     Public Sub TimeStepsNeverReachZero()
         Start(Header)
-        Open("TimeS", 1000, 3600)
+        Window.OpenSet("TimeS", 1000, 3600)
         Dialog.ButtonHHDec.PerformClick()
         Assert.Equal(1, SetTemp)
         Dialog.ButtonLDec.PerformClick()
@@ -203,7 +199,7 @@ Public Class Tests
     Public Sub DisplayShowsModeFormat(ByVal Mode As String, ByVal Source As Integer, ByVal Value As Integer, ByVal Shown As String)
         Start(Header)
         SourceType = Source
-        Open(Mode, Value, 3600)
+        Window.OpenSet(Mode, Value, 3600)
         Assert.Equal(Shown, Display())
     End Sub
 
