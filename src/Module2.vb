@@ -23,9 +23,10 @@ Module Module2
     ''' written with the ten default steps.
     ''' </summary>
     Public Sub Read(ByVal Grid As DataGridView, ByVal FileName As String)
+        Dim r As IO.StreamReader = Nothing
         Try
             If Not File.Exists(Environment.CurrentDirectory + FileName) Then TxtInitialize(FileName)
-            Dim r As IO.StreamReader = New IO.StreamReader(Environment.CurrentDirectory + FileName)
+            r = New IO.StreamReader(Environment.CurrentDirectory + FileName)
             Dim line As String = r.ReadLine()
             ' A first line starting with "MCP" is the header, and the loop reads only the lines
             ' after it.
@@ -71,7 +72,8 @@ Module Module2
             End While
             r.Close()
         Catch ex As Exception
-            ' On any failure, rows already added stay in the grid.
+            ' On any failure, rows already added stay in the grid, and the file is released.
+            If r IsNot Nothing Then r.Close()
             MessageBox.Show(ex.Message)
         End Try
     End Sub
