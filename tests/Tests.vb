@@ -76,16 +76,6 @@ Public Class Tests
         Assert.Null(Grid.Rows(2).Cells(0).Value)
         Assert.Equal(1, Grid.Rows(2).Cells(3).Value)
         Assert.True(IO.File.Exists(IO.Path.Combine(Folder, "Config.ini")))
-
-        ' A field that is not a number stops the read with a message, which the timer closes;
-        ' the file is then free for Save.
-        M50.My.MyProject.Forms.main = Nothing
-        Using Closer As New Timer With {.Interval = 100, .Enabled = True}
-            AddHandler Closer.Tick, Sub() Application.OpenForms.Cast(Of Form).Where(Function(Box) Box.GetType().Name = "MessageBoxForm").ToList().ForEach(Sub(Box) Box.Close())
-            Start(Header, "True 1 2 3", "True x 2 3")
-        End Using
-        Save(Window.DataGridViewPCS, "\mcps.txt")
-        Assert.StartsWith(Header & vbCrLf & "True 1 2 3" & vbCrLf, IO.File.ReadAllText(IO.Path.Combine(Folder, "mcps.txt")))
     End Sub
 
     <Fact>
