@@ -2,7 +2,7 @@ Public Class FormSet
 
     ''' <summary>
     ''' The value stored must use the same scale that TimerSetDis_Tick displays for the same
-    ''' AdjStstus.
+    ''' AdjStatus.
     ''' </summary>
     Private Sub ButtonOk_Click(sender As System.Object, e As System.EventArgs) Handles ButtonOk.Click
         Call FormClose()
@@ -12,56 +12,56 @@ Public Class FormSet
         ' The plain SetMV/SetMA/SetSV/SetSA modes store nothing here. They only pick a command
         ' number, and only while CommunicationFlag is set. Without it they fall through to the
         ' final Else and the value is dropped.
-        If AdjStstus = "SetMV" And CommunicationFlag Then
+        If AdjStatus = "SetMV" And CommunicationFlag Then
             Cmd_count = 6
-        ElseIf AdjStstus = "SetMA" And CommunicationFlag Then
+        ElseIf AdjStatus = "SetMA" And CommunicationFlag Then
             Cmd_count = 7
-        ElseIf AdjStstus = "SetM0V" Then
+        ElseIf AdjStatus = "SetM0V" Then
             SetMV(0) = SetTemp
-        ElseIf AdjStstus = "SetM0A" Then
+        ElseIf AdjStatus = "SetM0A" Then
             SetMA(0) = SetTemp
-        ElseIf AdjStstus = "SetM1V" Then
+        ElseIf AdjStatus = "SetM1V" Then
             SetMV(1) = SetTemp
-        ElseIf AdjStstus = "SetM1A" Then
+        ElseIf AdjStatus = "SetM1A" Then
             SetMA(1) = SetTemp
-        ElseIf AdjStstus = "SetM2V" Then
+        ElseIf AdjStatus = "SetM2V" Then
             SetMV(2) = SetTemp
-        ElseIf AdjStstus = "SetM2A" Then
+        ElseIf AdjStatus = "SetM2A" Then
             SetMA(2) = SetTemp
-        ElseIf AdjStstus = "SetM3V" Then
+        ElseIf AdjStatus = "SetM3V" Then
             SetMV(3) = SetTemp
-        ElseIf AdjStstus = "SetM3A" Then
+        ElseIf AdjStatus = "SetM3A" Then
             SetMA(3) = SetTemp
-        ElseIf AdjStstus = "SetM4V" Then
+        ElseIf AdjStatus = "SetM4V" Then
             SetMV(4) = SetTemp
-        ElseIf AdjStstus = "SetM4A" Then
+        ElseIf AdjStatus = "SetM4A" Then
             SetMA(4) = SetTemp
-        ElseIf AdjStstus = "SetM5V" Then
+        ElseIf AdjStatus = "SetM5V" Then
             SetMV(5) = SetTemp
-        ElseIf AdjStstus = "SetM5A" Then
+        ElseIf AdjStatus = "SetM5A" Then
             SetMA(5) = SetTemp
-        ElseIf AdjStstus = "SetM6V" Then
+        ElseIf AdjStatus = "SetM6V" Then
             SetMV(6) = SetTemp
-        ElseIf AdjStstus = "SetM6A" Then
+        ElseIf AdjStatus = "SetM6A" Then
             SetMA(6) = SetTemp
-        ElseIf AdjStstus = "SetM7V" Then
+        ElseIf AdjStatus = "SetM7V" Then
             SetMV(7) = SetTemp
-        ElseIf AdjStstus = "SetM7A" Then
+        ElseIf AdjStatus = "SetM7A" Then
             SetMA(7) = SetTemp
-        ElseIf AdjStstus = "SetM8V" Then
+        ElseIf AdjStatus = "SetM8V" Then
             SetMV(8) = SetTemp
-        ElseIf AdjStstus = "SetM8A" Then
+        ElseIf AdjStatus = "SetM8A" Then
             SetMA(8) = SetTemp
-        ElseIf AdjStstus = "SetM9V" Then
+        ElseIf AdjStatus = "SetM9V" Then
             SetMV(9) = SetTemp
-        ElseIf AdjStstus = "SetM9A" Then
+        ElseIf AdjStatus = "SetM9A" Then
             SetMA(9) = SetTemp
-        ElseIf AdjStstus = "ViewVM" Then
+        ElseIf AdjStatus = "ViewVM" Then
             ' Needs a current cell in DataGridViewPCM. The stored cell value is in volts: 123
             ' becomes 12.3. SaveMaster is enabled so the edit can be saved.
             main.DataGridViewPCM.Rows(main.DataGridViewPCM.CurrentRow.Index).Cells(main.DataGridViewPCM.CurrentCell.ColumnIndex).Value = SetTemp / 10
             main.SaveMaster.Enabled = True
-        ElseIf AdjStstus = "ViewAM" Then
+        ElseIf AdjStatus = "ViewAM" Then
             ' This must match the display scaling for "ViewAM": tenths for source types 4 and 5,
             ' hundredths otherwise.
             If SourceType = 4 Or SourceType = 5 Then
@@ -70,66 +70,66 @@ Public Class FormSet
                 main.DataGridViewPCM.Rows(main.DataGridViewPCM.CurrentRow.Index).Cells(main.DataGridViewPCM.CurrentCell.ColumnIndex).Value = SetTemp / 100
             End If
             main.SaveMaster.Enabled = True
-        ElseIf AdjStstus = "TimeM" Then
+        ElseIf AdjStatus = "TimeM" Then
             ' Time is stored as the raw integer with no scaling.
             main.DataGridViewPCM.Rows(main.DataGridViewPCM.CurrentRow.Index).Cells(main.DataGridViewPCM.CurrentCell.ColumnIndex).Value = SetTemp
             main.SaveMaster.Enabled = True
-        ElseIf AdjStstus = "SetSV" And CommunicationFlag Then
+        ElseIf AdjStatus = "SetSV" And CommunicationFlag Then
             Cmd_count = 16
-        ElseIf AdjStstus = "SetSA" And CommunicationFlag Then
+        ElseIf AdjStatus = "SetSA" And CommunicationFlag Then
             Cmd_count = 17
-        ElseIf AdjStstus = "SetS0V" Then
+        ElseIf AdjStatus = "SetS0V" Then
             SetSV(0) = SetTemp
-        ElseIf AdjStstus = "SetS0A" Then
+        ElseIf AdjStatus = "SetS0A" Then
             SetSA(0) = SetTemp
-        ElseIf AdjStstus = "SetS1V" Then
+        ElseIf AdjStatus = "SetS1V" Then
             SetSV(1) = SetTemp
-        ElseIf AdjStstus = "SetS1A" Then
+        ElseIf AdjStatus = "SetS1A" Then
             SetSA(1) = SetTemp
-        ElseIf AdjStstus = "SetS2V" Then
+        ElseIf AdjStatus = "SetS2V" Then
             SetSV(2) = SetTemp
-        ElseIf AdjStstus = "SetS2A" Then
+        ElseIf AdjStatus = "SetS2A" Then
             SetSA(2) = SetTemp
-        ElseIf AdjStstus = "SetS3V" Then
+        ElseIf AdjStatus = "SetS3V" Then
             SetSV(3) = SetTemp
-        ElseIf AdjStstus = "SetS3A" Then
+        ElseIf AdjStatus = "SetS3A" Then
             SetSA(3) = SetTemp
-        ElseIf AdjStstus = "SetS4V" Then
+        ElseIf AdjStatus = "SetS4V" Then
             SetSV(4) = SetTemp
-        ElseIf AdjStstus = "SetS4A" Then
+        ElseIf AdjStatus = "SetS4A" Then
             SetSA(4) = SetTemp
-        ElseIf AdjStstus = "SetS5V" Then
+        ElseIf AdjStatus = "SetS5V" Then
             SetSV(5) = SetTemp
-        ElseIf AdjStstus = "SetS5A" Then
+        ElseIf AdjStatus = "SetS5A" Then
             SetSA(5) = SetTemp
-        ElseIf AdjStstus = "SetS6V" Then
+        ElseIf AdjStatus = "SetS6V" Then
             SetSV(6) = SetTemp
-        ElseIf AdjStstus = "SetS6A" Then
+        ElseIf AdjStatus = "SetS6A" Then
             SetSA(6) = SetTemp
-        ElseIf AdjStstus = "SetS7V" Then
+        ElseIf AdjStatus = "SetS7V" Then
             SetSV(7) = SetTemp
-        ElseIf AdjStstus = "SetS7A" Then
+        ElseIf AdjStatus = "SetS7A" Then
             SetSA(7) = SetTemp
-        ElseIf AdjStstus = "SetS8V" Then
+        ElseIf AdjStatus = "SetS8V" Then
             SetSV(8) = SetTemp
-        ElseIf AdjStstus = "SetS8A" Then
+        ElseIf AdjStatus = "SetS8A" Then
             SetSA(8) = SetTemp
-        ElseIf AdjStstus = "SetS9V" Then
+        ElseIf AdjStatus = "SetS9V" Then
             SetSV(9) = SetTemp
-        ElseIf AdjStstus = "SetS9A" Then
+        ElseIf AdjStatus = "SetS9A" Then
             SetSA(9) = SetTemp
-        ElseIf AdjStstus = "ViewVS" Then
+        ElseIf AdjStatus = "ViewVS" Then
             main.DataGridViewPCS.Rows(main.DataGridViewPCS.CurrentRow.Index).Cells(main.DataGridViewPCS.CurrentCell.ColumnIndex).Value = SetTemp / 10
             main.SaveSlave.Enabled = True
-        ElseIf AdjStstus = "ViewAS" Then
+        ElseIf AdjStatus = "ViewAS" Then
             ' Slave current is always stored in hundredths: 123 becomes 1.23.
             main.DataGridViewPCS.Rows(main.DataGridViewPCS.CurrentRow.Index).Cells(main.DataGridViewPCS.CurrentCell.ColumnIndex).Value = SetTemp / 100
             main.SaveSlave.Enabled = True
-        ElseIf AdjStstus = "TimeS" Then
+        ElseIf AdjStatus = "TimeS" Then
             main.DataGridViewPCS.Rows(main.DataGridViewPCS.CurrentRow.Index).Cells(main.DataGridViewPCS.CurrentCell.ColumnIndex).Value = SetTemp
             main.SaveSlave.Enabled = True
         Else
-            AdjStstus = ""
+            AdjStatus = ""
         End If
         Call Me.Close()
     End Sub
@@ -157,7 +157,7 @@ Public Class FormSet
     ''' the first digit.
     ''' </summary>
     Private Sub TimerSetDis_Tick(sender As System.Object, e As System.EventArgs) Handles TimerSetDis.Tick
-        If AdjStstus = "SetMV" Then
+        If AdjStatus = "SetMV" Then
             If SetTemp < 100 And SetTemp >= 10 Then
                 ' SetTemp holds tenths of a volt: 45 gives Str " 45", shown as "04.5".
                 LabelSet.Text = "0" & Mid(Str(SetTemp), 2, 1) & "." & Mid(Str(SetTemp), 3, 1)
@@ -168,7 +168,7 @@ Public Class FormSet
                 ' A three-digit value such as 123 (Str " 123") is shown as "12.3".
                 LabelSet.Text = Mid(Str(SetTemp), 2, 1) & Mid(Str(SetTemp), 3, 1) & "." & Mid(Str(SetTemp), 4, 1)
             End If
-        ElseIf AdjStstus = "SetMA" Then
+        ElseIf AdjStatus = "SetMA" Then
             ' Source types 4 and 5 keep current in tenths of an amp, and every other type keeps it
             ' in hundredths, so the decimal point moves. 45 shows " 4.5" here and "0.45" in the
             ' other branch.
@@ -191,7 +191,7 @@ Public Class FormSet
                 End If
             End If
 
-        ElseIf AdjStstus = "SetM0V" Or AdjStstus = "SetM1V" Or AdjStstus = "SetM2V" Or AdjStstus = "SetM3V" Or AdjStstus = "SetM4V" Or AdjStstus = "SetM5V" Or AdjStstus = "SetM6V" Or AdjStstus = "SetM7V" Or AdjStstus = "SetM8V" Or AdjStstus = "SetM9V" Then
+        ElseIf AdjStatus = "SetM0V" Or AdjStatus = "SetM1V" Or AdjStatus = "SetM2V" Or AdjStatus = "SetM3V" Or AdjStatus = "SetM4V" Or AdjStatus = "SetM5V" Or AdjStatus = "SetM6V" Or AdjStatus = "SetM7V" Or AdjStatus = "SetM8V" Or AdjStatus = "SetM9V" Then
             If SetTemp < 100 And SetTemp >= 10 Then
                 LabelSet.Text = "0" & Mid(Str(SetTemp), 2, 1) & "." & Mid(Str(SetTemp), 3, 1)
             ElseIf SetTemp < 10 Then
@@ -199,7 +199,7 @@ Public Class FormSet
             Else
                 LabelSet.Text = Mid(Str(SetTemp), 2, 1) & Mid(Str(SetTemp), 3, 1) & "." & Mid(Str(SetTemp), 4, 1)
             End If
-        ElseIf AdjStstus = "SetM0A" Or AdjStstus = "SetM1A" Or AdjStstus = "SetM2A" Or AdjStstus = "SetM3A" Or AdjStstus = "SetM4A" Or AdjStstus = "SetM5A" Or AdjStstus = "SetM6A" Or AdjStstus = "SetM7A" Or AdjStstus = "SetM8A" Or AdjStstus = "SetM9A" Then
+        ElseIf AdjStatus = "SetM0A" Or AdjStatus = "SetM1A" Or AdjStatus = "SetM2A" Or AdjStatus = "SetM3A" Or AdjStatus = "SetM4A" Or AdjStatus = "SetM5A" Or AdjStatus = "SetM6A" Or AdjStatus = "SetM7A" Or AdjStatus = "SetM8A" Or AdjStatus = "SetM9A" Then
             If SourceType = 4 Or SourceType = 5 Then
                 If SetTemp < 100 And SetTemp >= 10 Then
                     LabelSet.Text = "0" & Mid(Str(SetTemp), 2, 1) & "." & Mid(Str(SetTemp), 3, 1)
@@ -217,7 +217,7 @@ Public Class FormSet
                     LabelSet.Text = Mid(Str(SetTemp), 2, 1) & "." & Mid(Str(SetTemp), 3, 1) & Mid(Str(SetTemp), 4, 1)
                 End If
             End If
-        ElseIf AdjStstus = "ViewVM" Then
+        ElseIf AdjStatus = "ViewVM" Then
             If SetTemp < 100 And SetTemp >= 10 Then
                 LabelSet.Text = "0" & Mid(Str(SetTemp), 2, 1) & "." & Mid(Str(SetTemp), 3, 1)
             ElseIf SetTemp < 10 Then
@@ -225,7 +225,7 @@ Public Class FormSet
             Else
                 LabelSet.Text = Mid(Str(SetTemp), 2, 1) & Mid(Str(SetTemp), 3, 1) & "." & Mid(Str(SetTemp), 4, 1)
             End If
-        ElseIf AdjStstus = "ViewAM" Then
+        ElseIf AdjStatus = "ViewAM" Then
             If SourceType = 4 Or SourceType = 5 Then
                 If SetTemp < 100 And SetTemp >= 10 Then
                     LabelSet.Text = " " & Mid(Str(SetTemp), 2, 1) & "." & Mid(Str(SetTemp), 3, 1)
@@ -244,7 +244,7 @@ Public Class FormSet
                 End If
             End If
 
-        ElseIf AdjStstus = "TimeM" Then
+        ElseIf AdjStatus = "TimeM" Then
             ' Time values have no decimal point and are zero-padded to four digits: 42 is shown as
             ' "0042".
             If SetTemp < 1000 And SetTemp >= 100 Then
@@ -256,7 +256,7 @@ Public Class FormSet
             Else
                 LabelSet.Text = Mid(Str(SetTemp), 2, 1) & Mid(Str(SetTemp), 3, 1) & Mid(Str(SetTemp), 4, 1) & Mid(Str(SetTemp), 5, 1)
             End If
-        ElseIf AdjStstus = "SetSV" Then
+        ElseIf AdjStatus = "SetSV" Then
             If SetTemp < 100 And SetTemp >= 10 Then
                 LabelSet.Text = "0" & Mid(Str(SetTemp), 2, 1) & "." & Mid(Str(SetTemp), 3, 1)
             ElseIf SetTemp < 10 Then
@@ -264,7 +264,7 @@ Public Class FormSet
             Else
                 LabelSet.Text = Mid(Str(SetTemp), 2, 1) & Mid(Str(SetTemp), 3, 1) & "." & Mid(Str(SetTemp), 4, 1)
             End If
-        ElseIf AdjStstus = "SetSA" Then
+        ElseIf AdjStatus = "SetSA" Then
             If SetTemp < 100 And SetTemp >= 10 Then
                 LabelSet.Text = "0." & Mid(Str(SetTemp), 2, 1) & Mid(Str(SetTemp), 3, 1)
             ElseIf SetTemp < 10 Then
@@ -272,7 +272,7 @@ Public Class FormSet
             Else
                 LabelSet.Text = Mid(Str(SetTemp), 2, 1) & "." & Mid(Str(SetTemp), 3, 1) & Mid(Str(SetTemp), 4, 1)
             End If
-        ElseIf AdjStstus = "SetS0V" Or AdjStstus = "SetS1V" Or AdjStstus = "SetS2V" Or AdjStstus = "SetS3V" Or AdjStstus = "SetS4V" Or AdjStstus = "SetS5V" Or AdjStstus = "SetS6V" Or AdjStstus = "SetS7V" Or AdjStstus = "SetS8V" Or AdjStstus = "SetS9V" Then
+        ElseIf AdjStatus = "SetS0V" Or AdjStatus = "SetS1V" Or AdjStatus = "SetS2V" Or AdjStatus = "SetS3V" Or AdjStatus = "SetS4V" Or AdjStatus = "SetS5V" Or AdjStatus = "SetS6V" Or AdjStatus = "SetS7V" Or AdjStatus = "SetS8V" Or AdjStatus = "SetS9V" Then
             If SetTemp < 100 And SetTemp >= 10 Then
                 LabelSet.Text = "0" & Mid(Str(SetTemp), 2, 1) & "." & Mid(Str(SetTemp), 3, 1)
             ElseIf SetTemp < 10 Then
@@ -280,7 +280,7 @@ Public Class FormSet
             Else
                 LabelSet.Text = Mid(Str(SetTemp), 2, 1) & Mid(Str(SetTemp), 3, 1) & "." & Mid(Str(SetTemp), 4, 1)
             End If
-        ElseIf AdjStstus = "SetS0A" Or AdjStstus = "SetS1A" Or AdjStstus = "SetS2A" Or AdjStstus = "SetS3A" Or AdjStstus = "SetS4A" Or AdjStstus = "SetS5A" Or AdjStstus = "SetS6A" Or AdjStstus = "SetS7A" Or AdjStstus = "SetS8A" Or AdjStstus = "SetS9A" Then
+        ElseIf AdjStatus = "SetS0A" Or AdjStatus = "SetS1A" Or AdjStatus = "SetS2A" Or AdjStatus = "SetS3A" Or AdjStatus = "SetS4A" Or AdjStatus = "SetS5A" Or AdjStatus = "SetS6A" Or AdjStatus = "SetS7A" Or AdjStatus = "SetS8A" Or AdjStatus = "SetS9A" Then
             ' Slave currents are always in hundredths, whatever SourceType is.
             If SetTemp < 100 And SetTemp >= 10 Then
                 LabelSet.Text = "0." & Mid(Str(SetTemp), 2, 1) & Mid(Str(SetTemp), 3, 1)
@@ -289,7 +289,7 @@ Public Class FormSet
             Else
                 LabelSet.Text = Mid(Str(SetTemp), 2, 1) & "." & Mid(Str(SetTemp), 3, 1) & Mid(Str(SetTemp), 4, 1)
             End If
-        ElseIf AdjStstus = "ViewVS" Then
+        ElseIf AdjStatus = "ViewVS" Then
             If SetTemp < 100 And SetTemp >= 10 Then
                 LabelSet.Text = "0" & Mid(Str(SetTemp), 2, 1) & "." & Mid(Str(SetTemp), 3, 1)
             ElseIf SetTemp < 10 Then
@@ -297,7 +297,7 @@ Public Class FormSet
             Else
                 LabelSet.Text = Mid(Str(SetTemp), 2, 1) & Mid(Str(SetTemp), 3, 1) & "." & Mid(Str(SetTemp), 4, 1)
             End If
-        ElseIf AdjStstus = "ViewAS" Then
+        ElseIf AdjStatus = "ViewAS" Then
             If SetTemp < 100 And SetTemp >= 10 Then
                 LabelSet.Text = "0." & Mid(Str(SetTemp), 2, 1) & Mid(Str(SetTemp), 3, 1)
             ElseIf SetTemp < 10 Then
@@ -305,7 +305,7 @@ Public Class FormSet
             Else
                 LabelSet.Text = Mid(Str(SetTemp), 2, 1) & "." & Mid(Str(SetTemp), 3, 1) & Mid(Str(SetTemp), 4, 1)
             End If
-        ElseIf AdjStstus = "TimeS" Then
+        ElseIf AdjStatus = "TimeS" Then
             If SetTemp < 1000 And SetTemp >= 100 Then
                 LabelSet.Text = "0" & Mid(Str(SetTemp), 2, 1) & Mid(Str(SetTemp), 3, 1) & Mid(Str(SetTemp), 4, 1)
             ElseIf SetTemp < 100 And SetTemp >= 10 Then
@@ -365,7 +365,7 @@ Public Class FormSet
         If SetTemp >= 100 Then
             SetTemp = SetTemp - 100
             ' Time settings never reach zero. In time mode, 100 minus 100 becomes 1.
-            If (AdjStstus = "TimeM" Or AdjStstus = "TimeS") And SetTemp = 0 Then SetTemp = 1
+            If (AdjStatus = "TimeM" Or AdjStatus = "TimeS") And SetTemp = 0 Then SetTemp = 1
             TrackBar_adj.Value = SetTemp
         End If
         TrackBar_adj.Value = SetTemp
@@ -375,7 +375,7 @@ Public Class FormSet
         ' In time mode, 1000 minus 1000 gives 1, the same floor as the smaller steps.
         If SetTemp >= 1000 Then
             SetTemp = SetTemp - 1000
-            If (AdjStstus = "TimeM" Or AdjStstus = "TimeS") And SetTemp = 0 Then SetTemp = 1
+            If (AdjStatus = "TimeM" Or AdjStatus = "TimeS") And SetTemp = 0 Then SetTemp = 1
             TrackBar_adj.Value = SetTemp
         End If
     End Sub
@@ -393,7 +393,7 @@ Public Class FormSet
         ' In time mode, 10 minus 10 gives 1.
         If SetTemp >= 10 Then
             SetTemp = SetTemp - 10
-            If (AdjStstus = "TimeM" Or AdjStstus = "TimeS") And SetTemp = 0 Then SetTemp = 1
+            If (AdjStatus = "TimeM" Or AdjStatus = "TimeS") And SetTemp = 0 Then SetTemp = 1
             TrackBar_adj.Value = SetTemp
         End If
     End Sub
@@ -412,7 +412,7 @@ Public Class FormSet
         If SetTemp >= 1 Then
             SetTemp = SetTemp - 1
             ' In time mode a value of 1 becomes 0 and is raised back to 1, so it stays at 1.
-            If (AdjStstus = "TimeM" Or AdjStstus = "TimeS") And SetTemp = 0 Then SetTemp = 1
+            If (AdjStatus = "TimeM" Or AdjStatus = "TimeS") And SetTemp = 0 Then SetTemp = 1
         End If
         TrackBar_adj.Value = SetTemp
     End Sub

@@ -1,6 +1,6 @@
 Module Module1
     ' The dialog's mode and the value it is setting, in the units its display shows.
-    Public AdjStstus As String = ""
+    Public AdjStatus As String = ""
     Public SetTemp As Integer
     Public SourceType As Integer = 0
     ' Nothing here links to the supply, so this stays False.

@@ -29,7 +29,7 @@ Public Class main
     ''' seconds. FormSet's FormClose enables main again.
     ''' </summary>
     Friend Sub OpenSet(ByVal Mode As String, ByVal Start As Integer, ByVal Maximum As Integer)
-        AdjStstus = Mode
+        AdjStatus = Mode
         SetTemp = Start
         FormSet.TrackBar_adj.Maximum = Maximum
         FormSet.TrackBar_adj.Value = Start

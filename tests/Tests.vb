@@ -11,7 +11,7 @@ Public Class Tests
         Environment.CurrentDirectory = Folder
         SourceType = 0
         CommunicationFlag = False
-        AdjStstus = ""
+        AdjStatus = ""
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
@@ -89,7 +89,7 @@ Public Class Tests
     Public Sub MainOpensDialogAtStartValue()
         Start(Header, "True 12.3 0.29 10")
         DoubleClick(Window.DataGridViewPCS, 0, 2)
-        Assert.Equal("ViewAS", AdjStstus)
+        Assert.Equal("ViewAS", AdjStatus)
         Assert.Equal(29, SetTemp)
         Assert.Equal(999, Dialog.TrackBar_adj.Maximum)
         Assert.False(Window.Enabled)
@@ -101,14 +101,14 @@ Public Class Tests
         SetMV(3) = 101
         Window.NumericMemM.Value = 3
         Window.ButtonMemMV.PerformClick()
-        Assert.Equal("SetM3V", AdjStstus)
+        Assert.Equal("SetM3V", AdjStatus)
         Assert.Equal(101, Dialog.TrackBar_adj.Value)
         Dialog.TrackBar_adj.Value = 120
         Dialog.ButtonOk.PerformClick()
         Assert.Equal(120, SetMV(3))
 
         DoubleClick(Window.DataGridViewPCS, 0, 3)
-        Assert.Equal("TimeS", AdjStstus)
+        Assert.Equal("TimeS", AdjStatus)
         Assert.Equal(10, SetTemp)
         Assert.Equal(3600, Dialog.TrackBar_adj.Maximum)
         Assert.True(Dialog.ButtonHHInc.Enabled)
@@ -122,7 +122,7 @@ Public Class Tests
         Start(Header)
         SourceType = 4
         DoubleClick(Window.DataGridViewPCM, 0, 2)
-        Assert.Equal("ViewAM", AdjStstus)
+        Assert.Equal("ViewAM", AdjStatus)
         Assert.Equal(100, Dialog.TrackBar_adj.Maximum)
         Dialog.TrackBar_adj.Value = 45
         Dialog.ButtonOk.PerformClick()
@@ -138,7 +138,7 @@ Public Class Tests
         Window.OpenSet("SetMA", 45, 999)
         Dialog.ButtonOk.PerformClick()
         Assert.Equal(0, Cmd_count)
-        Assert.Equal("", AdjStstus)
+        Assert.Equal("", AdjStatus)
         CommunicationFlag = True
         Window.OpenSet("SetSV", 45, 999)
         Dialog.ButtonOk.PerformClick()
