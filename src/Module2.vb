@@ -5,9 +5,9 @@ Module Module2
     Public ModeSlaveFlag As Boolean = True
     Public AutoRunSlaveFlag As Boolean = False
     Public SetSVoltage As Int16
-    Public SetSCunrrent As Int16
+    Public SetSCurrent As Int16
     Public DisSVoltage As Int16
-    Public DisSCunrrent As Int16
+    Public DisSCurrent As Int16
 
     Public StrTxt As String
     Public AutoRunSlaveCount As Integer
