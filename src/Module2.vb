@@ -104,15 +104,15 @@ Module Module2
 
     Public Sub ChangeConfigFile(ByVal nb As Int16, ByVal Str As String)
         ' The whole file is read and closed first, because the writer below empties it on opening.
-        Dim w As IO.StreamReader = New IO.StreamReader(Environment.CurrentDirectory + "\Config.ini")
+        Dim r As IO.StreamReader = New IO.StreamReader(Environment.CurrentDirectory + "\Config.ini")
         Dim StrTxt As String = ""
         Dim StrRead As String
-        While Not w.EndOfStream
-            StrTxt = StrTxt & w.ReadLine() & vbCrLf
+        While Not r.EndOfStream
+            StrTxt = StrTxt & r.ReadLine() & vbCrLf
         End While
-        w.Close()
+        r.Close()
 
-        Dim we As IO.StreamWriter = New IO.StreamWriter(Environment.CurrentDirectory + "\Config.ini")
+        Dim w As IO.StreamWriter = New IO.StreamWriter(Environment.CurrentDirectory + "\Config.ini")
         Select Case nb
             Case 6
                 ' Cases 6 and 7 edit the last line by position and expect two one-character
@@ -123,8 +123,8 @@ Module Module2
             Case 7
                 StrTxt = Mid(StrTxt, 1, Len(StrTxt) - 3) + Str
         End Select
-        we.Write(StrTxt)
-        we.Close()
+        w.Write(StrTxt)
+        w.Close()
     End Sub
 
     Public Sub CreateConfigFile(ByVal nb As Int16, ByVal Str As String)
