@@ -17,6 +17,8 @@ Module Module2
     Public AutoRunSlaveT() As Int32
     Public SlaveVTemp As Int32
     Public SlaveATemp As Int32
+    ' The first line of a program file, as TxtInitialize and Save write it.
+    Private ReadOnly ProgramHeader As String = "MCP" & Space(4) & "Voltage(V)" & Space(1) & "Current(A)" & Space(1) & "Time(S)" & vbCrLf
 
     ''' <summary>
     ''' Reads a program file of the current folder into an empty grid. A missing file is first
@@ -80,7 +82,7 @@ Module Module2
     Public Sub TxtInitialize(Optional ByVal FileName As String = "\mcp1.mcp")
         Dim StrTxt As String
         Dim w As IO.StreamWriter = New IO.StreamWriter(Environment.CurrentDirectory + FileName)
-        StrTxt = "MCP" & Space(4) & "Voltage(V)" & Space(1) & "Current(A)" & Space(1) & "Time(S)" & vbCrLf
+        StrTxt = ProgramHeader
         For i = 1 To 10
             StrTxt = StrTxt & "False     0        0       1" & vbCrLf
         Next
@@ -89,12 +91,12 @@ Module Module2
     End Sub
 
     ''' <summary>
-    ''' Writes a grid as Read parses it: TxtInitialize's header, then each step's flag (an empty
+    ''' Writes a grid as Read parses it: the header, then each step's flag (an empty
     ''' check box is False), voltage, current and time.
     ''' </summary>
     Public Sub Save(ByVal Grid As DataGridView, ByVal FileName As String)
         Dim w As IO.StreamWriter = New IO.StreamWriter(Environment.CurrentDirectory + FileName)
-        w.Write("MCP" & Space(4) & "Voltage(V)" & Space(1) & "Current(A)" & Space(1) & "Time(S)" & vbCrLf)
+        w.Write(ProgramHeader)
         For Each Row As DataGridViewRow In Grid.Rows
             w.Write(CBool(Row.Cells(0).Value) & " " & Row.Cells(1).Value & " " & Row.Cells(2).Value & " " & Row.Cells(3).Value & vbCrLf)
         Next
